@@ -4,6 +4,11 @@ Option Explicit On
 Partial Public Class SchedulerDataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class AppointmentParticipantDisplayOnlyInfoDataTable
         Inherits Global.System.Data.TypedTableBase(Of AppointmentParticipantDisplayOnlyInfoRow)
         
@@ -49,6 +54,226 @@ Partial Public Class SchedulerDataSet
         
         Private columnWICStatusCd As Global.System.Data.DataColumn
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "AppointmentParticipantDisplayOnlyInfo"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property APT_IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAPT_Id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property FullNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFullName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property EndorserFullNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEndorserFullName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property ProxyInColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProxyIn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property BFam_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBFam_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property SpecialNeedsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSpecialNeeds
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property ParticipantTypeCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParticipantTypeCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property HomePhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHomePhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property FFFamilyIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFFFamilyID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property SpokenLanguageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSpokenLanguage
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property Part_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPart_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property CardNrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCardNr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property FFMemberIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFFMemberID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property BirthDtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBirthDt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property DoNotCallInColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDoNotCallIn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property InvestigatorCdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvestigatorCd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property Cln_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCln_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property LA_IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLA_ID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property IndicatorsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIndicators
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property WICStatusDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWICStatusDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public ReadOnly Property WICStatusCdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWICStatusCd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As AppointmentParticipantDisplayOnlyInfoRow
+            Get
+                Return CType(Me.Rows(index),AppointmentParticipantDisplayOnlyInfoRow)
+            End Get
+        End Property
+        
         Public Event AppointmentParticipantDisplayOnlyInfoRowChanging As AppointmentParticipantDisplayOnlyInfoRowChangeEventHandler
         
         Public Event AppointmentParticipantDisplayOnlyInfoRowChanged As AppointmentParticipantDisplayOnlyInfoRowChangeEventHandler
@@ -56,6 +281,12 @@ Partial Public Class SchedulerDataSet
         Public Event AppointmentParticipantDisplayOnlyInfoRowDeleting As AppointmentParticipantDisplayOnlyInfoRowChangeEventHandler
         
         Public Event AppointmentParticipantDisplayOnlyInfoRowDeleted As AppointmentParticipantDisplayOnlyInfoRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Overloads Sub AddAppointmentParticipantDisplayOnlyInfoRow(ByVal row As AppointmentParticipantDisplayOnlyInfoRow)
+            Me.Rows.Add(row)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
@@ -577,6 +808,512 @@ Partial Public Class SchedulerDataSet
             Me.tableMasterScheduleColumn = CType(Me.Table,MasterScheduleColumnDataTable)
         End Sub
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property MS_Id() As Global.System.Guid
+            Get
+                Return CType(Me(Me.tableMasterScheduleColumn.MS_IdColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableMasterScheduleColumn.MS_IdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property SR_ID() As Global.System.Guid
+            Get
+                Return CType(Me(Me.tableMasterScheduleColumn.SR_IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableMasterScheduleColumn.SR_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property MasterScheduleRow() As MasterScheduleRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_MasterScheduleColumn_MasterSchedule")),MasterScheduleRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_MasterScheduleColumn_MasterSchedule"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ScheduleResourceRow() As ScheduleResourceRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_MasterScheduleColumn_ScheduleResource")),ScheduleResourceRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_MasterScheduleColumn_ScheduleResource"))
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class AppointmentParticipantDisplayOnlyInfoRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableAppointmentParticipantDisplayOnlyInfo As AppointmentParticipantDisplayOnlyInfoDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableAppointmentParticipantDisplayOnlyInfo = CType(Me.Table,AppointmentParticipantDisplayOnlyInfoDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property APT_Id() As Global.System.Guid
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.APT_IdColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.APT_IdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property FullName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.FullNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FullName' in table 'AppointmentParticipantDisplayOnlyInfo' "& _ 
+                            "is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.FullNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property EndorserFullName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.EndorserFullNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EndorserFullName' in table 'AppointmentParticipantDisplayOn"& _ 
+                            "lyInfo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.EndorserFullNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ProxyIn() As Boolean
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.ProxyInColumn),Boolean)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.ProxyInColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property BFam_ID() As Global.System.Guid
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.BFam_IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.BFam_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property SpecialNeeds() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.SpecialNeedsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SpecialNeeds' in table 'AppointmentParticipantDisplayOnlyIn"& _ 
+                            "fo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.SpecialNeedsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property ParticipantTypeCD() As String
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.ParticipantTypeCDColumn),String)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.ParticipantTypeCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property HomePhone() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.HomePhoneColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HomePhone' in table 'AppointmentParticipantDisplayOnlyInfo'"& _ 
+                            " is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.HomePhoneColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property FFFamilyID() As Integer
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.FFFamilyIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.FFFamilyIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property SpokenLanguage() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.SpokenLanguageColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SpokenLanguage' in table 'AppointmentParticipantDisplayOnly"& _ 
+                            "Info' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.SpokenLanguageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property Part_ID() As Global.System.Guid
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.Part_IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.Part_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property CardNr() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.CardNrColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CardNr' in table 'AppointmentParticipantDisplayOnlyInfo' is"& _ 
+                            " DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.CardNrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property FFMemberID() As Integer
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.FFMemberIDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.FFMemberIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property BirthDt() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.BirthDtColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BirthDt' in table 'AppointmentParticipantDisplayOnlyInfo' i"& _ 
+                            "s DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.BirthDtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property DoNotCallIn() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.DoNotCallInColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DoNotCallIn' in table 'AppointmentParticipantDisplayOnlyInf"& _ 
+                            "o' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.DoNotCallInColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property InvestigatorCd() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.InvestigatorCdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InvestigatorCd' in table 'AppointmentParticipantDisplayOnly"& _ 
+                            "Info' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.InvestigatorCdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property Cln_ID() As Global.System.Guid
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.Cln_IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.Cln_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property LA_ID() As Global.System.Guid
+            Get
+                Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.LA_IDColumn),Global.System.Guid)
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.LA_IDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property Indicators() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.IndicatorsColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Indicators' in table 'AppointmentParticipantDisplayOnlyInfo"& _ 
+                            "' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.IndicatorsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property WICStatusDesc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.WICStatusDescColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'WICStatusDesc' in table 'AppointmentParticipantDisplayOnlyI"& _ 
+                            "nfo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.WICStatusDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property WICStatusCd() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAppointmentParticipantDisplayOnlyInfo.WICStatusCdColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'WICStatusCd' in table 'AppointmentParticipantDisplayOnlyInf"& _ 
+                            "o' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAppointmentParticipantDisplayOnlyInfo.WICStatusCdColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Property AppointmentRow() As AppointmentRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("Appointment_AppointmentParticipantDisplayOnlyInfo")),AppointmentRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("Appointment_AppointmentParticipantDisplayOnlyInfo"))
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsFullNameNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.FullNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetFullNameNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.FullNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsEndorserFullNameNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.EndorserFullNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetEndorserFullNameNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.EndorserFullNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsSpecialNeedsNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.SpecialNeedsColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetSpecialNeedsNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.SpecialNeedsColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsHomePhoneNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.HomePhoneColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetHomePhoneNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.HomePhoneColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsSpokenLanguageNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.SpokenLanguageColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetSpokenLanguageNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.SpokenLanguageColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsCardNrNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.CardNrColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetCardNrNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.CardNrColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsBirthDtNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.BirthDtColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetBirthDtNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.BirthDtColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsDoNotCallInNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.DoNotCallInColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetDoNotCallInNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.DoNotCallInColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsInvestigatorCdNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.InvestigatorCdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetInvestigatorCdNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.InvestigatorCdColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsIndicatorsNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.IndicatorsColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetIndicatorsNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.IndicatorsColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsWICStatusDescNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.WICStatusDescColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetWICStatusDescNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.WICStatusDescColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Function IsWICStatusCdNull() As Boolean
+            Return Me.IsNull(Me.tableAppointmentParticipantDisplayOnlyInfo.WICStatusCdColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Public Sub SetWICStatusCdNull()
+            Me(Me.tableAppointmentParticipantDisplayOnlyInfo.WICStatusCdColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
     
 End Class
