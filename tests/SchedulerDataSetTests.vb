@@ -123,21 +123,27 @@ Public Class SchedulerDataSetTests
     End Sub
 
     <Fact>
-    Public Sub AFilledDataSetCrossesXmlSerializerWithItsRows()
+    Public Sub AFilledDataSetCrossesXmlWithItsRows()
         Dim clinic As New ClinicDay(Guid.NewGuid(), Day)
         Dim ds As New SchedulerDataSet()
         ds.FillSchedulerDataByClinicIdAndDateRange(clinic.ClinicID, Day, Day.AddDays(1))
         Dim serializer As New System.Xml.Serialization.XmlSerializer(GetType(SchedulerDataSet))
         Dim text As New System.IO.StringWriter()
+        Dim written As New System.IO.StringWriter()
 
         serializer.Serialize(text, ds)
         Dim copy = CType(serializer.Deserialize(New System.IO.StringReader(text.ToString())), SchedulerDataSet)
+        ds.WriteXml(written)
+        Dim read As New SchedulerDataSet()
+        read.ReadXml(New System.IO.StringReader(written.ToString()))
 
         For Each table As System.Data.DataTable In ds.Tables
             Assert.Equal(table.Rows.Count, copy.Tables(table.TableName).Rows.Count)
+            Assert.Equal(table.Rows.Count, read.Tables(table.TableName).Rows.Count)
         Next
         Assert.Equal("Certification", copy.Appointment.FindByID(clinic.AppointmentID).Subject)
         Assert.Equal(clinic.AppointmentID, copy.Appointment.Single().GetAppointmentParticipantRows().Single().APT_Id)
+        Assert.Equal(clinic.ParticipantCounselingPointID, read.CompletedNtrEd.Single().GetParticipantCounselingPointRows().Single().ID)
     End Sub
 
     <Fact>
