@@ -1,7 +1,5 @@
 ' Stand-in for Microsoft SQL Server, used to run the library here (no SQL Server can run here).
 ' This file: runs translated statements on PostgreSQL through Npgsql and turns the results into TDS tokens.
-Imports Npgsql
-Imports NpgsqlTypes
 
 Public Class StatementError
     Inherits Exception

@@ -6,10 +6,6 @@
 '                                    [--pg-password x] [--verbose]
 ' Environment: STANDIN_PORT, STANDIN_PG_HOST, STANDIN_PG_PORT, STANDIN_PG_DB, STANDIN_PG_USER, STANDIN_PG_PASSWORD,
 '              STANDIN_VERBOSE=1 (logs every statement to stderr).
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Threading
-Imports Npgsql
 
 Module Program
     Function Main(args As String()) As Integer

@@ -1,9 +1,5 @@
 ' Stand-in for Microsoft SQL Server, used to run the library here (no SQL Server can run here).
 ' This file: one client connection - PRELOGIN, LOGIN7, SQL batches, RPC (sp_executesql) and ATTENTION.
-Imports System.IO
-Imports System.Net.Sockets
-Imports System.Text
-Imports Npgsql
 
 Public Class Session
     Private ReadOnly Client As TcpClient

@@ -1,8 +1,5 @@
 ' Stand-in for Microsoft SQL Server, used to run the library here (no SQL Server can run here).
 ' This file: TDS packets, tokens and the encoding of the SQL Server data types (from MS-TDS).
-Imports System.IO
-Imports System.Numerics
-Imports System.Text
 
 Public Class TdsMessage
     Public Type As Byte

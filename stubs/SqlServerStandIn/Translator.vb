@@ -1,7 +1,5 @@
 ' Stand-in for Microsoft SQL Server, used to run the library here (no SQL Server can run here).
 ' This file: rewrites T-SQL statements into PostgreSQL statements.
-Imports System.Text
-Imports System.Text.RegularExpressions
 
 Public Enum TokKind
     Word
