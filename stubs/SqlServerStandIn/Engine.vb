@@ -131,13 +131,12 @@ Public Class Engine
                 End If
                 cmd.Parameters.Add(MakeParameter(v, unknownAsText))
             Next
-            Dim part As New TokenWriter()
             Dim rows As Long = 0
             Dim affected As Integer
             Using reader = cmd.ExecuteReader()
                 If reader.FieldCount > 0 Then
                     Dim cols = DescribeColumns(reader, st)
-                    part.ColMetadata(cols)
+                    tw.ColMetadata(cols)
                     Dim values(cols.Count - 1) As Object
                     While reader.Read()
                         For c = 0 To cols.Count - 1
@@ -152,14 +151,13 @@ Public Class Engine
                                 values(c) = reader.GetValue(c)
                             End If
                         Next
-                        part.Row(cols, values)
+                        tw.Row(cols, values)
                         rows += 1
                     End While
                 End If
                 While reader.NextResult() : End While
                 affected = reader.RecordsAffected
             End Using
-            tw.Append(part)
             Dim status = more
             Dim curCmd As UShort = 0
             Dim count As Long = 0
@@ -181,20 +179,13 @@ Public Class Engine
         If tv IsNot Nothing Then tdsType = tv.TdsType : v = tv.Value
         Select Case tdsType
             Case &H24 : p.NpgsqlDbType = NpgsqlDbType.Uuid
-            Case &H26
-                p.NpgsqlDbType = NpgsqlDbType.Integer
-                If TypeOf v Is Long Then p.NpgsqlDbType = NpgsqlDbType.Bigint
-                If TypeOf v Is Short Then p.NpgsqlDbType = NpgsqlDbType.Smallint
+            Case &H26 : p.NpgsqlDbType = NpgsqlDbType.Integer
             Case &H68 : p.NpgsqlDbType = NpgsqlDbType.Boolean
-            Case &H6D : p.NpgsqlDbType = NpgsqlDbType.Double
-            Case &H6A, &H6C, &H6E : p.NpgsqlDbType = NpgsqlDbType.Numeric
-            Case &H6F, &H2A
+            Case &H6F
                 p.NpgsqlDbType = NpgsqlDbType.Timestamp
                 If TypeOf v Is DateTime Then v = DateTime.SpecifyKind(CDate(v), DateTimeKind.Unspecified)
             Case &H2B : p.NpgsqlDbType = NpgsqlDbType.TimestampTz
-            Case &H28 : p.NpgsqlDbType = NpgsqlDbType.Date
-            Case &H29 : p.NpgsqlDbType = NpgsqlDbType.Time
-            Case &HA5, &HAD : p.NpgsqlDbType = NpgsqlDbType.Bytea
+            Case &HA5 : p.NpgsqlDbType = NpgsqlDbType.Bytea
             Case Else
                 ' strings: let PostgreSQL infer the type from the context (char(n) compares as char(n), as on SQL Server)
                 p.NpgsqlDbType = If(unknownAsText, NpgsqlDbType.Text, NpgsqlDbType.Unknown)
@@ -227,12 +218,8 @@ Public Class Engine
             Select Case baseName.Trim()
                 Case "uuid" : c.Kind = ColKind.Guid
                 Case "integer" : c.Kind = ColKind.Int4
-                Case "bigint" : c.Kind = ColKind.Int8
-                Case "smallint" : c.Kind = ColKind.Int2
                 Case "boolean" : c.Kind = ColKind.Bit
-                Case "double precision" : c.Kind = ColKind.Float8
-                Case "real" : c.Kind = ColKind.Float4
-                Case "timestamp without time zone", "timestamp", "date" : c.Kind = ColKind.DateTime
+                Case "timestamp without time zone", "timestamp" : c.Kind = ColKind.DateTime
                 Case "timestamp with time zone", "timestamptz" : c.Kind = ColKind.DateTimeOffset
                 Case "bytea" : c.Kind = ColKind.VarBinaryMax
                 Case "numeric"

@@ -97,9 +97,7 @@ End Module
 ' Kinds of result columns that the stand-in sends.
 Public Enum ColKind
     Guid
-    Int2
     Int4
-    Int8
     Bit
     NVarChar
     NChar
@@ -107,8 +105,6 @@ Public Enum ColKind
     DateTime
     DateTimeOffset
     DecimalN
-    Float8
-    Float4
     VarBinaryMax
 End Enum
 
@@ -217,12 +213,8 @@ Public Class TokenWriter
             W.Write(CUShort(&H9))     ' nullable, updatable unknown
             Select Case c.Kind
                 Case ColKind.Guid : W.Write(CByte(&H24)) : W.Write(CByte(16))
-                Case ColKind.Int2 : W.Write(CByte(&H26)) : W.Write(CByte(2))
                 Case ColKind.Int4 : W.Write(CByte(&H26)) : W.Write(CByte(4))
-                Case ColKind.Int8 : W.Write(CByte(&H26)) : W.Write(CByte(8))
                 Case ColKind.Bit : W.Write(CByte(&H68)) : W.Write(CByte(1))
-                Case ColKind.Float8 : W.Write(CByte(&H6D)) : W.Write(CByte(8))
-                Case ColKind.Float4 : W.Write(CByte(&H6D)) : W.Write(CByte(4))
                 Case ColKind.DateTime : W.Write(CByte(&H6F)) : W.Write(CByte(8))
                 Case ColKind.DateTimeOffset : W.Write(CByte(&H2B)) : W.Write(CByte(7))
                 Case ColKind.DecimalN
@@ -279,12 +271,8 @@ Public Class TokenWriter
         If isNull Then W.Write(CByte(0)) : Return
         Select Case c.Kind
             Case ColKind.Guid : W.Write(CByte(16)) : W.Write(CType(v, Guid).ToByteArray())
-            Case ColKind.Int2 : W.Write(CByte(2)) : W.Write(Convert.ToInt16(v))
             Case ColKind.Int4 : W.Write(CByte(4)) : W.Write(Convert.ToInt32(v))
-            Case ColKind.Int8 : W.Write(CByte(8)) : W.Write(Convert.ToInt64(v))
             Case ColKind.Bit : W.Write(CByte(1)) : W.Write(If(CBool(v), CByte(1), CByte(0)))
-            Case ColKind.Float8 : W.Write(CByte(8)) : W.Write(Convert.ToDouble(v))
-            Case ColKind.Float4 : W.Write(CByte(4)) : W.Write(Convert.ToSingle(v))
             Case ColKind.DateTime
                 Dim days As Integer, ticks As Integer
                 EncodeDateTime(CDate(v), days, ticks)
@@ -379,23 +367,20 @@ Public Class TdsReader
         Dim t = tdsType
         Dim maxLen As Integer = 0, scale As Integer = 0
         Select Case t
-            Case &H24, &H26, &H68, &H6D, &H6E, &H6F                  ' GUID, INTN, BITN, FLTN, MONEYN, DATETIMN
+            Case &H24, &H26, &H68, &H6F                              ' GUID, INTN, BITN, DATETIMN
                 maxLen = U8()
-            Case &H6A, &H6C                                          ' DECIMALN, NUMERICN
-                maxLen = U8() : U8() : scale = U8()
-            Case &H28                                                ' DATEN
-            Case &H29, &H2A, &H2B                                    ' TIMEN, DATETIME2N, DATETIMEOFFSETN
+            Case &H2B                                                ' DATETIMEOFFSETN
                 scale = U8()
             Case &HA7, &HAF, &HE7, &HEF                              ' BIGVARCHAR, BIGCHAR, NVARCHAR, NCHAR
                 maxLen = U16() : Pos += 5
-            Case &HA5, &HAD                                          ' BIGVARBINARY, BIGBINARY
+            Case &HA5                                                ' BIGVARBINARY
                 maxLen = U16()
             Case Else
                 Throw New NotSupportedException("Parameter TDS type 0x" & t.ToString("X2") & " is not supported by the stand-in.")
         End Select
 
         Select Case t
-            Case &HA7, &HAF, &HE7, &HEF, &HA5, &HAD
+            Case &HA7, &HAF, &HE7, &HEF, &HA5
                 Dim raw As Byte()
                 If maxLen = &HFFFF Then
                     raw = ReadPlp()
@@ -404,7 +389,7 @@ Public Class TdsReader
                     raw = If(n = &HFFFF, Nothing, Bytes(n))
                 End If
                 If raw Is Nothing Then Return DBNull.Value
-                If t = &HA5 OrElse t = &HAD Then Return raw
+                If t = &HA5 Then Return raw
                 If t = &HE7 OrElse t = &HEF Then Return Encoding.Unicode.GetString(raw)
                 Return Encoding.GetEncoding(1252).GetString(raw)
         End Select
@@ -415,19 +400,8 @@ Public Class TdsReader
         Dim result As Object
         Select Case t
             Case &H24 : result = New Guid(Bytes(16))
-            Case &H26
-                Select Case len
-                    Case 1 : result = CShort(Data(Pos))
-                    Case 2 : result = BitConverter.ToInt16(Data, Pos)
-                    Case 4 : result = BitConverter.ToInt32(Data, Pos)
-                    Case Else : result = BitConverter.ToInt64(Data, Pos)
-                End Select
+            Case &H26 : result = BitConverter.ToInt32(Data, Pos)
             Case &H68 : result = Data(Pos) <> 0
-            Case &H6D : result = If(len = 4, CDbl(BitConverter.ToSingle(Data, Pos)), BitConverter.ToDouble(Data, Pos))
-            Case &H6E
-                Dim m As Long = If(len = 4, CLng(BitConverter.ToInt32(Data, Pos)),
-                                    (CLng(BitConverter.ToInt32(Data, Pos)) << 32) Or BitConverter.ToUInt32(Data, Pos + 4))
-                result = m / 10000D
             Case &H6F
                 If len = 4 Then
                     result = Base1900.AddDays(BitConverter.ToUInt16(Data, Pos)).AddMinutes(BitConverter.ToUInt16(Data, Pos + 2))
@@ -437,33 +411,12 @@ Public Class TdsReader
                     Dim ms = CLng(Math.Floor(ticks / 0.3 + 0.5))
                     result = Base1900.AddDays(days).AddTicks(ms * TimeSpan.TicksPerMillisecond)
                 End If
-            Case &H6A, &H6C
-                Dim positive = Data(Pos) = 1
-                Dim mag(len - 1) As Byte                     ' one extra zero byte keeps it non-negative
-                Buffer.BlockCopy(Data, Pos + 1, mag, 0, len - 1)
-                Dim bi = New BigInteger(mag)
-                Dim d = CDec(bi)
-                For i = 1 To scale
-                    d /= 10D
-                Next
-                result = If(positive, d, -d)
-            Case &H28
-                result = DateTime.MinValue.AddDays(UIntN(3))
-            Case Else                                        ' time, datetime2, datetimeoffset
+            Case Else                                        ' datetimeoffset
                 Dim tlen = If(scale <= 2, 3, If(scale <= 4, 4, 5))
-                Dim time As Long = 0
-                If t <> &H28 Then time = UIntN(tlen) * CLng(Math.Pow(10, 7 - scale))
-                If t = &H29 Then
-                    result = TimeSpan.FromTicks(time)
-                Else
-                    Dim dt = DateTime.MinValue.AddDays(UIntN(3)).AddTicks(time)
-                    If t = &H2A Then
-                        result = dt
-                    Else
-                        Pos += 2                             ' offset: the value is already UTC
-                        result = New DateTimeOffset(DateTime.SpecifyKind(dt, DateTimeKind.Unspecified), TimeSpan.Zero)
-                    End If
-                End If
+                Dim time = UIntN(tlen) * CLng(Math.Pow(10, 7 - scale))
+                Dim dt = DateTime.MinValue.AddDays(UIntN(3)).AddTicks(time)
+                Pos += 2                                     ' offset: the value is already UTC
+                result = New DateTimeOffset(DateTime.SpecifyKind(dt, DateTimeKind.Unspecified), TimeSpan.Zero)
         End Select
         Pos = start + len
         Return result
