@@ -635,7 +635,7 @@ Partial Public Class AppointmentParticipantDisplayDataSet
             Me.columnParticipantTypeCD.MaxLength = 4
             Me.columnHighRiskIn.AllowDBNull = false
             Me.columnName.ReadOnly = true
-            Me.columnName.MaxLength = 96
+            Me.columnName.MaxLength = 97
             Me.columnPart_ID.AllowDBNull = false
             Me.columnAppointmentTypeCd.MaxLength = 4
             Me.columnAppointmentStatusCd.MaxLength = 4

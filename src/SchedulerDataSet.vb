@@ -162,6 +162,10 @@ Partial Public Class SchedulerDataSet
         masterScheduleColumnTA = Nothing
 
         appointmentTA.FillByClinicId(Me.Appointment, ClinicID)
+        appointmentTA.Connection.Close()
+        appointmentTA.Dispose()
+        appointmentTA = Nothing
+
         appointmentParticipantTA.FillByClinicId(Me.AppointmentParticipant, ClinicID)
         appointmentParticipantTA.Connection.Close()
         appointmentParticipantTA.Dispose()
@@ -435,18 +439,12 @@ Partial Public Class SchedulerDataSet
         rows = Me.MasterSchedule.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
         masterScheduleTA.Update(rows)
 
-        rows = Me.MasterScheduleColumn.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        masterScheduleColumnTA.Update(rows)
         masterScheduleTA.Connection.Close()
         masterScheduleTA.Dispose()
         masterScheduleTA = Nothing
 
-        masterScheduleColumnTA.Connection.Close()
-        masterScheduleColumnTA.Dispose()
-        masterScheduleColumnTA = Nothing
-
-        ' Schedule resources are saved after the master schedule tables and before the appointment
-        ' tables.
+        ' Schedule resources are saved after the deleted schedule columns and before the added and
+        ' changed ones, which point at them.
         rows = Me.ScheduleResource.Select(Nothing, Nothing, DataViewRowState.Deleted)
         scheduleResourceTa.Update(rows)
 
@@ -455,6 +453,12 @@ Partial Public Class SchedulerDataSet
         scheduleResourceTa.Connection.Close()
         scheduleResourceTa.Dispose()
         scheduleResourceTa = Nothing
+
+        rows = Me.MasterScheduleColumn.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
+        masterScheduleColumnTA.Update(rows)
+        masterScheduleColumnTA.Connection.Close()
+        masterScheduleColumnTA.Dispose()
+        masterScheduleColumnTA = Nothing
 
 
         ' The appointment tables are deleted in the order counseling points, then participants,

@@ -19,6 +19,11 @@ Public Class AdapterTests
         Assert.True(row.IsMiscarriageInNull())
         Assert.Equal(Day.AddDays(30), row.DueDt)
         Assert.Equal("CERT", row.AppointmentTypeCd)
+
+        ' A middle name stands between first and last name.
+        ClinicDay.Execute("UPDATE FamilyMember SET MiddleName = 'Sofia' WHERE ID IN (SELECT FMem_ID FROM Participant WHERE ID = @p0)", clinic.PartID)
+        adapter.Fill(table, clinic.AppointmentID)
+        Assert.Equal("Ana Sofia Lopez Jr", table.Single().Name)
     End Sub
 
     <Fact>

@@ -26,8 +26,6 @@ Public Class ClinicDay
         WriteParticipant()
         Execute("INSERT INTO MasterScheduleUpdateHistory (ID, Cln_ID) VALUES (@p0, @p1)", HistoryID, clinicID)
 
-        ' A schedule column refers to its resource, and resources are saved after schedule
-        ' columns, so the resource goes in a save of its own first.
         Dim ds As New SchedulerDataSet()
         Dim resource = ds.ScheduleResource.NewScheduleResourceRow()
         resource.Resource_Id = ResourceID
@@ -37,8 +35,6 @@ Public Class ClinicDay
         duration.ID = DurationID
         duration.Cln_ID = clinicID
         ds.AppointmentDuration.AddAppointmentDurationRow(duration)
-        ds.SaveSchedulerDataSet()
-
         Dim schedule = NewSchedule(ds, ScheduleID)
         Dim column = ds.MasterScheduleColumn.NewMasterScheduleColumnRow()
         column.MS_Id = ScheduleID

@@ -46,6 +46,11 @@ Public Class SchedulerDataSetTests
         Assert.Equal(2, ds.AppointmentDuration.Count)
         Assert.Equal(2, ds.MasterScheduleUpdateHistory.Count)
         Assert.NotNull(ds.MasterScheduleUpdateHistory.FindByID(outside.HistoryID))
+
+        ' A range that ends a second before midnight keeps the next day's schedule out.
+        Dim dayOnly As New SchedulerDataSet()
+        dayOnly.FillSchedulerDataByClinicIdAndDateRange(inside.ClinicID, Day, Day.AddDays(1).AddSeconds(-1))
+        Assert.Equal(inside.ScheduleID, dayOnly.MasterSchedule.Single().Id)
     End Sub
 
     <Fact>
@@ -152,16 +157,20 @@ Public Class SchedulerDataSetTests
         Dim ds As New SchedulerDataSet()
         ds.FillSchedulerDataByClinicIdAndDateRange(clinic.ClinicID, Day, Day.AddDays(1))
 
-        ' Parents deleted with their children, and new parents saved with new children.
+        ' Parents deleted with their children, and new parents saved with new children in one call.
         ds.MasterScheduleColumn.Single().Delete()
         ds.MasterSchedule.Single().Delete()
         ds.ParticipantCounselingPoint.Single().Delete()
         ds.CompletedNtrEd.Single().Delete()
         Dim scheduleID = Guid.NewGuid(), completedID = Guid.NewGuid()
         clinic.NewSchedule(ds, scheduleID)
+        Dim resource = ds.ScheduleResource.NewScheduleResourceRow()
+        resource.Resource_Id = Guid.NewGuid()
+        resource.Cln_ID = clinic.ClinicID
+        ds.ScheduleResource.AddScheduleResourceRow(resource)
         Dim column = ds.MasterScheduleColumn.NewMasterScheduleColumnRow()
         column.MS_Id = scheduleID
-        column.SR_ID = clinic.ResourceID
+        column.SR_ID = resource.Resource_Id
         ds.MasterScheduleColumn.AddMasterScheduleColumnRow(column)
         Dim completed = ds.CompletedNtrEd.NewCompletedNtrEdRow()
         completed.ID = completedID
@@ -176,6 +185,7 @@ Public Class SchedulerDataSetTests
         Dim reloaded As New SchedulerDataSet()
         reloaded.FillSchedulerDataByClinicIdAndDateRange(clinic.ClinicID, Day, Day.AddDays(1))
         Assert.Equal(scheduleID, reloaded.MasterScheduleColumn.Single().MS_Id)
+        Assert.Equal(resource.Resource_Id, reloaded.MasterScheduleColumn.Single().SR_ID)
         Assert.Equal(completedID, reloaded.ParticipantCounselingPoint.Single().CNE_ID)
 
         ' A participant of an appointment that does not exist breaks FK_AppointmentParticipant_Appointment.

@@ -129,7 +129,7 @@ Namespace AppointmentParticipantDisplayDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT     Participant.FMEligibleIn, Participant.FosterChildIn, FamilyMember."& _ 
-                "FirstName + COALESCE (FamilyMember.MiddleName + ' ', ' ') "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      "& _ 
+                "FirstName + COALESCE (' ' + FamilyMember.MiddleName + ' ', ' ') "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      "& _ 
                 "+ FamilyMember.LastName + COALESCE (' ' + FamilyMember.LastNameSuffix, '') A"& _ 
                 "S Name, FamilyMember.SpecialNeeds, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      Be"& _ 
                 "nefitFamily.NeedInterpreterIn, BloodWork.CollectionDt, Participant.MiscarriageIn"& _ 
