@@ -146,7 +146,7 @@ Partial Public Class SchedulerDataSet
         Dim scheduleResourceTa As New SchedulerDataSetTableAdapters.ScheduleResourceTableAdapter
         Dim appointmentNutritionalTa As New SchedulerDataSetTableAdapters.AppointmentNutritionalCounselingPointTableAdapter
         Dim appointmentDisplayOnlyInfoTa As New SchedulerDataSetTableAdapters.AppointmentParticipantDisplayOnlyInfoTableAdapter
-        Dim completedNntEdTa As New SchedulerDataSetTableAdapters.CompletedNtrEdTableAdapter
+        Dim completedNtrEdTa As New SchedulerDataSetTableAdapters.CompletedNtrEdTableAdapter
         Dim participantCounselingPointTa As New SchedulerDataSetTableAdapters.ParticipantCounselingPointTableAdapter
         Dim signatureImageTa As New SchedulerDataSetTableAdapters.SignatureImageTableAdapter
         Dim durationTa As New SchedulerDataSetTableAdapters.AppointmentDurationTableAdapter
@@ -188,10 +188,10 @@ Partial Public Class SchedulerDataSet
         appointmentDisplayOnlyInfoTa = Nothing
 
         ' No clinic ID is passed to these three fills, unlike the other tables in this method.
-        completedNntEdTa.Fill(Me.CompletedNtrEd)
-        completedNntEdTa.Connection.Close()
-        completedNntEdTa.Dispose()
-        completedNntEdTa = Nothing
+        completedNtrEdTa.Fill(Me.CompletedNtrEd)
+        completedNtrEdTa.Connection.Close()
+        completedNtrEdTa.Dispose()
+        completedNtrEdTa = Nothing
 
         participantCounselingPointTa.Fill(Me.ParticipantCounselingPoint)
         participantCounselingPointTa.Connection.Close()
@@ -222,7 +222,7 @@ Partial Public Class SchedulerDataSet
         Dim scheduleResourceTa As New SchedulerDataSetTableAdapters.ScheduleResourceTableAdapter
         Dim appointmentNutritionalTa As New SchedulerDataSetTableAdapters.AppointmentNutritionalCounselingPointTableAdapter
         Dim appointmentDisplayOnlyInfoTa As New SchedulerDataSetTableAdapters.AppointmentParticipantDisplayOnlyInfoTableAdapter
-        Dim completedNntEdTa As New SchedulerDataSetTableAdapters.CompletedNtrEdTableAdapter
+        Dim completedNtrEdTa As New SchedulerDataSetTableAdapters.CompletedNtrEdTableAdapter
         Dim participantCounselingPointTa As New SchedulerDataSetTableAdapters.ParticipantCounselingPointTableAdapter
         Dim signatureImageTa As New SchedulerDataSetTableAdapters.SignatureImageTableAdapter
         Dim durationTa As New SchedulerDataSetTableAdapters.AppointmentDurationTableAdapter
@@ -273,10 +273,10 @@ Partial Public Class SchedulerDataSet
 
         ' This fill takes the table as its first argument like the Fill methods, and it is limited
         ' to the clinic and date range.
-        completedNntEdTa.GetCompletedNtrEd(Me.CompletedNtrEd, ClinicID, StartDate, EndDate)
-        completedNntEdTa.Connection.Close()
-        completedNntEdTa.Dispose()
-        completedNntEdTa = Nothing
+        completedNtrEdTa.GetCompletedNtrEd(Me.CompletedNtrEd, ClinicID, StartDate, EndDate)
+        completedNtrEdTa.Connection.Close()
+        completedNtrEdTa.Dispose()
+        completedNtrEdTa = Nothing
 
         participantCounselingPointTa.GetParticipantCounselingPoints(Me.ParticipantCounselingPoint, ClinicID, StartDate, EndDate)
         participantCounselingPointTa.Connection.Close()
@@ -358,7 +358,7 @@ Partial Public Class SchedulerDataSet
         Dim appointmentParticipantTA As New SchedulerDataSetTableAdapters.AppointmentParticipantTableAdapter
         Dim appointmentNutritionalTa As New SchedulerDataSetTableAdapters.AppointmentNutritionalCounselingPointTableAdapter
         Dim appointmentDisplayOnlyInfoTa As New SchedulerDataSetTableAdapters.AppointmentParticipantDisplayOnlyInfoTableAdapter
-        Dim completedNntEdTa As New SchedulerDataSetTableAdapters.CompletedNtrEdTableAdapter
+        Dim completedNtrEdTa As New SchedulerDataSetTableAdapters.CompletedNtrEdTableAdapter
         Dim participantCounselingPointTa As New SchedulerDataSetTableAdapters.ParticipantCounselingPointTableAdapter
         Dim signatureImageTa As New SchedulerDataSetTableAdapters.SignatureImageTableAdapter
 
@@ -389,10 +389,10 @@ Partial Public Class SchedulerDataSet
         signatureImageTa.Dispose()
         signatureImageTa = Nothing
 
-        completedNntEdTa.FillAppointmentDetails(Me.CompletedNtrEd, aptId)
-        completedNntEdTa.Connection.Close()
-        completedNntEdTa.Dispose()
-        completedNntEdTa = Nothing
+        completedNtrEdTa.FillAppointmentDetails(Me.CompletedNtrEd, aptId)
+        completedNtrEdTa.Connection.Close()
+        completedNtrEdTa.Dispose()
+        completedNtrEdTa = Nothing
 
         participantCounselingPointTa.FillAppointmentDetails(Me.ParticipantCounselingPoint, aptId)
         participantCounselingPointTa.Connection.Close()
@@ -416,7 +416,7 @@ Partial Public Class SchedulerDataSet
         Dim appointmentTA As New SchedulerDataSetTableAdapters.AppointmentTableAdapter
         Dim appointmentParticipantTA As New SchedulerDataSetTableAdapters.AppointmentParticipantTableAdapter
         Dim appointmentNutritionalTa As New SchedulerDataSetTableAdapters.AppointmentNutritionalCounselingPointTableAdapter
-        Dim completedNntEdTa As New SchedulerDataSetTableAdapters.CompletedNtrEdTableAdapter
+        Dim completedNtrEdTa As New SchedulerDataSetTableAdapters.CompletedNtrEdTableAdapter
         Dim participantCounselingPointTa As New SchedulerDataSetTableAdapters.ParticipantCounselingPointTableAdapter
         Dim signatureImageTa As New SchedulerDataSetTableAdapters.SignatureImageTableAdapter
         Dim durationTa As New SchedulerDataSetTableAdapters.AppointmentDurationTableAdapter
@@ -502,17 +502,17 @@ Partial Public Class SchedulerDataSet
         participantCounselingPointTa.Update(rows)
 
         rows = Me.CompletedNtrEd.Select(Nothing, Nothing, DataViewRowState.Deleted)
-        completedNntEdTa.Update(rows)
+        completedNtrEdTa.Update(rows)
 
         rows = Me.CompletedNtrEd.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
-        completedNntEdTa.Update(rows)
+        completedNtrEdTa.Update(rows)
 
         rows = Me.ParticipantCounselingPoint.Select(Nothing, Nothing, DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)
         participantCounselingPointTa.Update(rows)
 
-        completedNntEdTa.Connection.Close()
-        completedNntEdTa.Dispose()
-        completedNntEdTa = Nothing
+        completedNtrEdTa.Connection.Close()
+        completedNtrEdTa.Dispose()
+        completedNtrEdTa = Nothing
 
         participantCounselingPointTa.Connection.Close()
         participantCounselingPointTa.Dispose()
